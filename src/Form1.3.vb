@@ -64,9 +64,7 @@ Partial Public Class Form1
                 Else
                     MsgBox("There are no Warcraft III: Reign of Chaos CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
-            ' The label has no space in "FrozenThrone", unlike the message text. The label is what
-            ' has to match the item.
-            Case "Warcraft III: FrozenThrone"
+            Case "Warcraft III: Frozen Throne"
                 strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys")
                 If strExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys", True) ' Loads WarcraftIIIEXPKeys file.
@@ -75,9 +73,7 @@ Partial Public Class Form1
                 Else
                     MsgBox("There are no Warcraft III: Frozen Throne CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
-            ' The label has no space in "StarcraftII", unlike the message text. The label is what
-            ' has to match the item.
-            Case "StarcraftII"
+            Case "Starcraft II"
                 strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys")
                 If strExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys", True) ' Loads StarcraftIIKeys file.
@@ -158,7 +154,7 @@ Partial Public Class Form1
                         Loop
                     End Using
                 End If
-            Case "Warcraft III: FrozenThrone"
+            Case "Warcraft III: Frozen Throne"
                 strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys")
                 If strExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys", True) ' Loads WarcraftIIIEXPKeys file.
@@ -167,7 +163,7 @@ Partial Public Class Form1
                         Loop
                     End Using
                 End If
-            Case "StarcraftII"
+            Case "Starcraft II"
                 strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys")
                 If strExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys", True) ' Loads StarcraftIIKeys file.
