@@ -1814,6 +1814,7 @@ Partial Class Form1
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(60, 20)
         Me.TextBox22.TabIndex = 12
+        Me.TextBox22.Text = "3000"
         '
         'CheckBox5
         '
