@@ -35,6 +35,10 @@ Namespace ApplicationSettings
             xmlSettings.Save(strPath)
         End Sub
 
+        Public Function GetSettingBool(ByVal section As String, ByVal key As String, ByVal defaultValue As Boolean) As Boolean
+            Return CBool(GetSettingStr(section, key, defaultValue.ToString))
+        End Function
+
         Public Sub SaveSettingBool(ByVal section As String, ByVal key As String, ByVal value As Boolean)
             SaveSettingStr(section, key, value.ToString)
         End Sub

@@ -100,7 +100,7 @@ Partial Public Class Form1
         TextBox9.Text = Config.GetSettingStr("Game", "Verbyte", "")
         TextBox36.Text = Config.GetSettingStr("Profile", "Trigger", "")
         TextBox8.Text = Config.GetSettingStr("Profile", "E-Mail", "")
-        Config.SaveSettingBool("Game", "D2 Realms", False)
+        CheckBox11.Checked = Config.GetSettingBool("Game", "D2 Realms", False)
 
         Dim ConfigFile As String = Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Config.txt"
         Dim TempIndex As Integer = 0
@@ -243,7 +243,8 @@ NewBot:
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         RichTextBox6.Text = ""
 
-        ' Needs a selected log; with nothing selected, SelectedItem.ToString throws.
+        ' With no log selected, nothing is opened.
+        If lstLogfiles.SelectedItem Is Nothing Then Exit Sub
         Dim sr As New IO.StreamReader(Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92) & lstLogfiles.SelectedItem.ToString)
         RichTextBox6.Text = sr.ReadToEnd()
         sr.Close()
@@ -268,7 +269,8 @@ NewBot:
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Deletes the file first, then drops the same name from the list. If the delete throws,
-        ' the list is left unchanged.
+        ' the list is left unchanged. With no log selected, nothing is deleted.
+        If lstLogfiles.SelectedItem Is Nothing Then Exit Sub
         System.IO.File.Delete(Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92) & lstLogfiles.SelectedItem.ToString)
         lstLogfiles.Items.Remove(lstLogfiles.SelectedItem.ToString)
     End Sub
@@ -278,16 +280,16 @@ NewBot:
         timesent = TimeOfDay
         Dim datesent As String = DateString
         Dim strtimesent As String = CStr(timesent)
-        ' Only the typed text is lowercased; the trigger is compared exactly as it stands in
-        ' TextBox36.
-        Select Case LCase(textsent)
+        ' Only the command after the trigger is lowercased; the trigger is compared exactly as it
+        ' stands in TextBox36.
+        Select Case TextBox36.Text & LCase(Mid(textsent, Len(TextBox36.Text) + 1))
             Case TextBox36.Text & "unload" : Exit Sub
             ' Ends the process at once, without the exit prompt and without writing the day's log.
             Case TextBox36.Text & "quit" : End
-            ' Prints only when Idle is currently off; the flag itself is not changed here.
-            Case TextBox36.Text & "idle on" : If Idle = False Then RichTextBox5.Text = RichTextBox5.Text & vbCrLf & datesent & " : " & strtimesent & " : Idle Activated"
-            ' Prints only when Idle is currently on; the flag itself is not changed here.
-            Case TextBox36.Text & "idle off" : If Idle = True Then RichTextBox5.Text = RichTextBox5.Text & vbCrLf & datesent & " : " & strtimesent & " : Idle Deactivated"
+            ' Only when Idle is currently off: checks Enable, which sets the flag, and prints.
+            Case TextBox36.Text & "idle on" : If Idle = False Then RadioButton19.Checked = True : RichTextBox5.Text = RichTextBox5.Text & vbCrLf & datesent & " : " & strtimesent & " : Idle Activated"
+            ' Only when Idle is currently on: checks Disable, which clears the flag, and prints.
+            Case TextBox36.Text & "idle off" : If Idle = True Then RadioButton20.Checked = True : RichTextBox5.Text = RichTextBox5.Text & vbCrLf & datesent & " : " & strtimesent & " : Idle Deactivated"
             Case Else : RichTextBox5.Text = RichTextBox5.Text & vbCrLf & datesent & " : " & strtimesent & " : " & textsent & " is not a valid command" 'Default
         End Select
     End Sub
@@ -354,11 +356,10 @@ NewBot:
     End Sub
 
     ''' <summary>
-    ''' Hides the recruit icon; the other recruit options set the icon image but do not make it
-    ''' visible again.
+    ''' Hides the recruit icon; choosing any other recruit option unchecks this one and shows it.
     ''' </summary>
     Private Sub RadioButton38_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton38.CheckedChanged
-        IcoRecruit.Visible = False
+        IcoRecruit.Visible = Not RadioButton38.Checked
     End Sub
 
 #End Region

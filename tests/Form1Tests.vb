@@ -60,6 +60,7 @@ Public Class Form1Tests
         Assert.EndsWith(" : .dance is not a valid command", Form.RichTextBox5.Text)
         Send(Form, ".idle on")
         Assert.EndsWith(" : Idle Activated", Form.RichTextBox5.Text)
+        Assert.True(Form.RadioButton19.Checked)
         Dim Before As String = Form.RichTextBox5.Text
         Send(Form, ".unload")
         Assert.Equal(Before, Form.RichTextBox5.Text)
@@ -95,6 +96,7 @@ Public Class Form1Tests
         Form.TextBox9.Text = "D3"
         Form.TextBox36.Text = "!"
         Form.TextBox8.Text = "zen@mail.example"
+        Form.CheckBox11.Checked = True
         Form.TabBox.SelectedTab = Form.TabPage4
         Form.Button9.PerformClick()
 
@@ -104,6 +106,7 @@ Public Class Form1Tests
             Assert.Equal({"Zenlebex", "secret", "jbls.org", "useast.battle.net", "Starcraft", "KEY-ONE", "EXP-ONE", "Clan Home", "D3", "!", "zen@mail.example"},
                          {Form.TextBox11.Text, Form.TextBox10.Text, Form.ComboBox7.Text, Form.ComboBox8.Text, Form.ComboBox4.Text, Form.ComboBox3.Text,
                           Form.ComboBox2.Text, Form.TextBox6.Text, Form.TextBox9.Text, Form.TextBox36.Text, Form.TextBox8.Text})
+            Assert.True(Form.CheckBox11.Checked)
         Next
         Dim Config As New HallucinationBot.ApplicationSettings.AppSettings(DataPath & "\Config")
         Assert.Equal("Zenlebex", Config.GetSettingStr("Profile", "Username", ""))
@@ -143,8 +146,12 @@ Public Class Form1Tests
         Dim Form As HallucinationBot.Form1 = StartForm()
         ' Mono lists the name with a leading "/", which Open and Delete join back all the same.
         Assert.EndsWith("01-02-2026", Assert.Single(Form.lstLogfiles.Items))
-        Form.lstLogfiles.SelectedIndex = 0
         Form.TabBox.SelectedTab = Form.TabPage5
+        ' With no log selected, Open and Delete do nothing.
+        Form.Button6.PerformClick()
+        Form.Button7.PerformClick()
+        Assert.True(File.Exists(DataPath & "\Logs\01-02-2026"))
+        Form.lstLogfiles.SelectedIndex = 0
         Form.Button6.PerformClick()
         Assert.Equal("an old session", Form.RichTextBox6.Text)
         Form.Button7.PerformClick()
