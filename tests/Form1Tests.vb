@@ -61,6 +61,8 @@ Public Class Form1Tests
         Send(Form, ".idle on")
         Assert.EndsWith(" : Idle Activated", Form.RichTextBox5.Text)
         Assert.True(Form.RadioButton19.Checked)
+        Send(Form, ".idle off")
+        Assert.EndsWith(" : Idle Deactivated", Form.RichTextBox5.Text)
         Dim Before As String = Form.RichTextBox5.Text
         Send(Form, ".unload")
         Assert.Equal(Before, Form.RichTextBox5.Text)
@@ -74,8 +76,6 @@ Public Class Form1Tests
         Dim Before As String = Form.RichTextBox5.Text
         Send(Form, ".idle on")
         Assert.Equal(Before, Form.RichTextBox5.Text)
-        Send(Form, ".idle off")
-        Assert.EndsWith(" : Idle Deactivated", Form.RichTextBox5.Text)
         Form.RadioButton20.Checked = True
         Before = Form.RichTextBox5.Text
         Send(Form, ".idle off")
