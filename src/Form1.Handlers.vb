@@ -421,7 +421,7 @@ NewBot:
                 D3Keys.Close()
             End Using
         ElseIf RadioButton9.Checked = True Then
-            strHalluciantionKey.Add(TextBox1.Text)
+            strHallucinationKey.Add(TextBox1.Text)
             Using HallucinationKeys As New System.IO.StreamWriter(Application.StartupPath + Chr(92) + "Data" + Chr(92) + "CDKeys" + Chr(92) + "HallucinationKeys", True)
                 HallucinationKeys.WriteLine(TextBox1.Text)
                 HallucinationKeys.Close()

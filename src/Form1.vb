@@ -22,7 +22,7 @@ Partial Public Class Form1
     Private strDiabloIIExpKey As New ArrayList
     Private strDiabloIIIKey As New ArrayList
     Private strStarcraftIIKey As New ArrayList
-    Private strHalluciantionKey As New ArrayList
+    Private strHallucinationKey As New ArrayList
 
     Public Sub New()
         InitializeComponent()
