@@ -5,10 +5,9 @@ Partial Public Class Form1
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents RichTextBox3 As System.Windows.Forms.RichTextBox
     ''' <summary>
-    ''' Holds the File.Exists result as the String "True" or "False". Each If converts it back to
-    ''' Boolean, so it must only ever receive one of those two values.
+    ''' Holds whether the key file of the game just chosen exists.
     ''' </summary>
-    Dim strExists As String
+    Dim blnExists As Boolean
     ''' <summary>
     ''' Each Case label must equal the ComboBox1 item text exactly, spelling and spacing included.
     ''' Text that matches no label does nothing and shows no message. ComboBox4 maps the same labels
@@ -17,8 +16,8 @@ Partial Public Class Form1
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Select Case ComboBox1.Text
             Case "Warcraft II"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIKeys")
+                If blnExists Then
                     ' Passing True lets StreamReader choose the encoding from a byte order mark. A
                     ' file without one is read as UTF-8.
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIKeys", True) ' Loads WarcraftIIKeys file.
@@ -29,8 +28,8 @@ Partial Public Class Form1
                     MsgBox("There are no Warcraft II CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "Starcraft"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\StarcraftKeys", True) ' Loads StarcraftKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -38,8 +37,8 @@ Partial Public Class Form1
                     MsgBox("There are no Starcraft CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "Diablo II"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\DiabloIIKeys", True) ' Loads DiabloIIKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -47,8 +46,8 @@ Partial Public Class Form1
                     MsgBox("There are no Diablo II CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "Diablo II: Lord of Destruction"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIEXPKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIEXPKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\DiabloIIEXPKeys", True) ' Loads DiabloIIEXPKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -56,8 +55,8 @@ Partial Public Class Form1
                     MsgBox("There are no Diablo II: Lord of Destruction CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "Warcraft III: Reign of Chaos"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIIKeys", True) ' Loads WarcraftIIIKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -65,8 +64,8 @@ Partial Public Class Form1
                     MsgBox("There are no Warcraft III: Reign of Chaos CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "Warcraft III: Frozen Throne"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys", True) ' Loads WarcraftIIIEXPKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -74,8 +73,8 @@ Partial Public Class Form1
                     MsgBox("There are no Warcraft III: Frozen Throne CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "Starcraft II"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys", True) ' Loads StarcraftIIKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -83,8 +82,8 @@ Partial Public Class Form1
                     MsgBox("There are no Starcraft II CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "Diablo 3"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\DiabloIIIKeys", True) ' Loads DiabloIIIKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -92,8 +91,8 @@ Partial Public Class Form1
                     MsgBox("There are no Diablo 3 CD Keys", MsgBoxStyle.Information, "Error: Not Found")
                 End If
             Case "HallucinationBot BETA Key"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\HallucinationKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\HallucinationKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\HallucinationKeys", True) ' Loads HallucinationKeys file.
                         RichTextBox3.Text = SR.ReadToEnd()
                     End Using
@@ -108,8 +107,8 @@ Partial Public Class Form1
         ComboBox3.Items.Clear()
         Select Case ComboBox4.Text
             Case "Warcraft II"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIKeys", True) ' Loads WarcraftIIKeys file.
                         ' Each line becomes one item with its line break removed. Blank lines are
                         ' added as empty items, and an empty file adds none.
@@ -119,8 +118,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "Starcraft"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\StarcraftKeys", True) ' Loads StarcraftKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
@@ -128,8 +127,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "Diablo II"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\DiabloIIKeys", True) ' Loads DiabloIIKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
@@ -137,8 +136,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "Diablo II: Lord of Destruction"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIEXPKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIEXPKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\DiabloIIEXPKeys", True) ' Loads DiabloIIEXPKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
@@ -146,8 +145,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "Warcraft III: Reign of Chaos"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIIKeys", True) ' Loads WarcraftIIIKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
@@ -155,8 +154,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "Warcraft III: Frozen Throne"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\WarcraftIIIEXPKeys", True) ' Loads WarcraftIIIEXPKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
@@ -164,8 +163,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "Starcraft II"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\StarcraftIIKeys", True) ' Loads StarcraftIIKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
@@ -173,8 +172,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "Diablo 3"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIIKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\DiabloIIIKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\DiabloIIIKeys", True) ' Loads DiabloIIIKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
@@ -182,8 +181,8 @@ Partial Public Class Form1
                     End Using
                 End If
             Case "HallucinationBot BETA Key"
-                strExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\HallucinationKeys")
-                If strExists Then
+                blnExists = System.IO.File.Exists(Application.StartupPath & "\Data\CDKeys\HallucinationKeys")
+                If blnExists Then
                     Using SR As StreamReader = New StreamReader(Application.StartupPath & "\Data\CDKeys\HallucinationKeys", True) ' Loads HallucinationKeys file.
                         Do While SR.EndOfStream = False
                             ComboBox3.Items.Add(SR.ReadLine())
