@@ -102,14 +102,10 @@ Partial Public Class Form1
         TextBox8.Text = Config.GetSettingStr("Profile", "E-Mail", "")
         CheckBox11.Checked = Config.GetSettingBool("Game", "D2 Realms", False)
 
-        Dim ConfigFile As String = Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Config.txt"
-        Dim TempIndex As Integer = 0
-
         Directories()
         ' Date and time are read once, so all welcome lines carry the same stamp.
         Dim datesent As String = DateString
-        Dim TempTime As String = CStr(TimeOfDay)
-        Dim timesent As String = TempTime
+        Dim timesent As String = CStr(TimeOfDay)
 
         'Welcome
         RichTextBox5.Text = RichTextBox5.Text & vbCrLf & datesent & " : " & timesent & " : " & "Welcome to Hallucination Bot"
@@ -136,12 +132,12 @@ NewBot:
     End Sub
 
     Private Sub Directories()
-        Dim strExeFile As String
+        Dim strLogFile As String
         Dim strFilename As String
         ' Lists only the file names; the folder prefix is stripped so the entries can be joined
         ' back onto the same folder when opening or deleting.
-        For Each strExeFile In System.IO.Directory.GetFiles(Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92))
-            strFilename = strExeFile.Replace(Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92), "")
+        For Each strLogFile In System.IO.Directory.GetFiles(Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92))
+            strFilename = strLogFile.Replace(Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92), "")
             lstLogfiles.Items.Add(strFilename)
         Next
     End Sub
@@ -188,7 +184,6 @@ NewBot:
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim datesent As String = DateString
-        Dim Config As String = Application.StartupPath & Chr(92) + "Logs" + Chr(92) + datesent + ".txt"
 
         Dim varExit As Integer
 
@@ -211,31 +206,27 @@ NewBot:
     ''' Turns slashes into hyphens so a date text can be used in a file name.
     ''' </summary>
     Private Function ConvertDatetime(ByRef timedate As String)
-        Return CType(timedate, String).Replace("/", "-")
+        Return timedate.Replace("/", "-")
     End Function
 
     ''' <summary>
     ''' Appends every console line to Data\Logs\&lt;name&gt;, ending each with CRLF. The file is
     ''' created if absent. No extension is added to the name.
     ''' </summary>
-    Public Sub LogWrite(ByVal DateTime3 As String)
-        Dim time3 As String
-        Dim line2 As String
-        Dim Ioc2 As Integer
+    Public Sub LogWrite(ByVal datesent As String)
+        Dim intLine As Integer
         Dim arrLine() As String
-        Dim varConfigFile As String
+        Dim varLogFile As String
 
-        time3 = DateTime3
-        varConfigFile = Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92) & time3
+        varLogFile = Application.StartupPath & Chr(92) + "Data" + Chr(92) + "Logs" + Chr(92) & datesent
         ' True opens in append mode, so earlier sessions' text is kept.
-        Using F3 As New System.IO.StreamWriter(varConfigFile, True)
+        Using LogWriter As New System.IO.StreamWriter(varLogFile, True)
             arrLine = RichTextBox5.Lines
-            For Ioc2 = 0 To arrLine.Length - 1
-                line2 = arrLine(Ioc2)
-                F3.Write(line2)
-                F3.Write(vbCrLf)
-            Next Ioc2
-            F3.Close()
+            For intLine = 0 To arrLine.Length - 1
+                LogWriter.Write(arrLine(intLine))
+                LogWriter.Write(vbCrLf)
+            Next intLine
+            LogWriter.Close()
         End Using
 
     End Sub
@@ -251,10 +242,8 @@ NewBot:
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim timesent As DateTime
-        timesent = TimeOfDay
         Dim datesent As String = DateString
-        Dim strtimesent As String = CStr(timesent)
+        Dim strtimesent As String = CStr(TimeOfDay)
         ' TextBox2 acts as a fixed prefix; only TextBox3 is cleared after sending.
         Dim textsent As String = TextBox2.Text & TextBox3.Text
         TextBox3.Text = ""
@@ -276,10 +265,8 @@ NewBot:
     End Sub
 
     Private Sub Functions(ByVal textsent As String)
-        Dim timesent As DateTime
-        timesent = TimeOfDay
         Dim datesent As String = DateString
-        Dim strtimesent As String = CStr(timesent)
+        Dim strtimesent As String = CStr(TimeOfDay)
         ' Only the command after the trigger is lowercased; the trigger is compared exactly as it
         ' stands in TextBox36.
         Select Case TextBox36.Text & LCase(Mid(textsent, Len(TextBox36.Text) + 1))
