@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Security.Cryptography
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox

@@ -1,6 +1,3 @@
-Imports System.Xml.XPath
-Imports System.Math
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
